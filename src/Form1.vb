@@ -24,7 +24,7 @@ Public Class Form1
         实发工资.ReadOnly = True
         Login.Show()
         说明.ReadOnly = True
-        说明.Text = "帮助：" & vbCrLf & "1.右键单击计算和清零数据。" & vbCrLf & "2.普通用户密码为123.超级用户密码为admin" & vbCrLf & _
+        说明.Text = "帮助：" & vbCrLf & "1.右键单击计算和清零数据。" & vbCrLf & "2.普通用户密码为123.超级用户密码在配置文件中设置" & vbCrLf & _
         "3.病假扣除为30%，夜宵补助为8元/天，个人所得税为2013最新税率表计算，起征点为3500（注：三险一金为免税金额）" & vbCrLf & _
         "4.因个人所得税和公积金的计算方式作者不清楚所以为添加公式（默认值为2000底薪的参考值） 用户可以根据实际情况自行填写" & vbCrLf & _
         "4.更多软件下载请关注作者的部落阁 http://author-blog.example 或 非凡软件站 http://http://www.crsky.com/" & vbCrLf & _

@@ -33,7 +33,7 @@ Public Class Login
             Form1.Text = "薪资计算器-普通用户"
             Me.Close()
 
-        ElseIf yhm.Text = "超级用户" And mm.Text = "admin" Then
+        ElseIf yhm.Text = "超级用户" And mm.Text = My.Settings.超级用户密码 Then
 
             ' The super account enables every field the ordinary one does, plus the rest.
             Form1.工作天数.Enabled = True

@@ -1,6 +1,15 @@
 Public Class LoginTests
     Inherits FormTest
 
+    ''' <summary>
+    ''' Mono's settings provider reads the entry assembly's config, and the test host has none, so the
+    ''' super password the program ships in src/App.config, this assembly's config, is handed in here.
+    ''' </summary>
+    Public Sub New()
+        Dim shipped = CType(Configuration.ConfigurationManager.GetSection("applicationSettings/薪资计算器.My.MySettings"), Configuration.ClientSettingsSection)
+        薪资计算器.My.Settings("超级用户密码") = shipped.Settings.Get("超级用户密码").Value.ValueXml.InnerText
+    End Sub
+
     ''' <summary>The first <paramref name="unlocked"/> inputs are the ones the account enables.</summary>
     <Theory>
     <InlineData("普通用户", "123", "薪资计算器-普通用户", 11)>
@@ -31,6 +40,18 @@ Public Class LoginTests
         Assert.True(薪资计算器.My.Forms.Login.Visible)
         Assert.Equal("薪资计算器-未登录", Main.Text)
         Assert.False(Main.G11.Enabled)
+    End Sub
+
+    <Fact>
+    Public Sub TheSuperPasswordIsTheOneSetInTheConfiguration()
+        薪资计算器.My.Settings("超级用户密码") = "另设的密码"
+        薪资计算器.My.Forms.Login.yhm.Text = "超级用户"
+        薪资计算器.My.Forms.Login.mm.Text = "admin"
+        Assert.Equal("用户名或密码错误!", MessageShownBy(AddressOf 薪资计算器.My.Forms.Login.OK.PerformClick))
+
+        薪资计算器.My.Forms.Login.mm.Text = "另设的密码"
+        薪资计算器.My.Forms.Login.OK.PerformClick()
+        Assert.Equal("薪资计算器-超级用户", Main.Text)
     End Sub
 
     <Fact>

@@ -43,6 +43,14 @@ Namespace My
                 Return defaultInstance
             End Get
         End Property
+
+        <Global.System.Configuration.ApplicationScopedSettingAttribute(), _
+         Global.System.Diagnostics.DebuggerNonUserCodeAttribute()> _
+        Public ReadOnly Property 超级用户密码() As String
+            Get
+                Return CType(Me("超级用户密码"), String)
+            End Get
+        End Property
     End Class
 End Namespace
 
