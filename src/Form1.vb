@@ -9,8 +9,8 @@ Public Class Form1
         Dim list As Process() = System.Diagnostics.Process.GetProcessesByName(va)
         If list.Length > 1 Then
             MessageBox.Show("程序已运行，请不要重复打开!", "提示", MessageBoxButtons.OK, MessageBoxIcon.Exclamation)
-            ' Close does not leave this handler, so the lines below still run.
             Me.Close()
+            Exit Sub
         End If
         G1.ReadOnly = True
         G2.ReadOnly = True
