@@ -107,7 +107,7 @@ Partial Class Form1
         Me.zt = New System.Windows.Forms.TextBox()
         Me.bj = New System.Windows.Forms.TextBox()
         Me.Label58 = New System.Windows.Forms.Label()
-        Me.lable57 = New System.Windows.Forms.Label()
+        Me.Label57 = New System.Windows.Forms.Label()
         Me.Label31 = New System.Windows.Forms.Label()
         Me.Label22 = New System.Windows.Forms.Label()
         Me.sj = New System.Windows.Forms.TextBox()
@@ -851,7 +851,7 @@ Partial Class Form1
         Me.GroupBox5.Controls.Add(Me.zt)
         Me.GroupBox5.Controls.Add(Me.bj)
         Me.GroupBox5.Controls.Add(Me.Label58)
-        Me.GroupBox5.Controls.Add(Me.lable57)
+        Me.GroupBox5.Controls.Add(Me.Label57)
         Me.GroupBox5.Controls.Add(Me.Label31)
         Me.GroupBox5.Controls.Add(Me.Label22)
         Me.GroupBox5.Controls.Add(Me.sj)
@@ -945,14 +945,14 @@ Partial Class Form1
         Me.Label58.TabIndex = 2
         Me.Label58.Text = "迟到/早退"
         '
-        'lable57
+        'Label57
         '
-        Me.lable57.AutoSize = True
-        Me.lable57.Location = New System.Drawing.Point(136, 105)
-        Me.lable57.Name = "lable57"
-        Me.lable57.Size = New System.Drawing.Size(17, 12)
-        Me.lable57.TabIndex = 2
-        Me.lable57.Text = "分"
+        Me.Label57.AutoSize = True
+        Me.Label57.Location = New System.Drawing.Point(136, 105)
+        Me.Label57.Name = "Label57"
+        Me.Label57.Size = New System.Drawing.Size(17, 12)
+        Me.Label57.TabIndex = 2
+        Me.Label57.Text = "分"
         '
         'Label31
         '
@@ -1301,7 +1301,7 @@ Partial Class Form1
     Friend WithEvents zts As System.Windows.Forms.TextBox
     Friend WithEvents zt As System.Windows.Forms.TextBox
     Friend WithEvents Label58 As System.Windows.Forms.Label
-    Friend WithEvents lable57 As System.Windows.Forms.Label
+    Friend WithEvents Label57 As System.Windows.Forms.Label
     Friend WithEvents Label56 As System.Windows.Forms.Label
     Friend WithEvents Label33 As System.Windows.Forms.Label
     Friend WithEvents Label34 As System.Windows.Forms.Label
